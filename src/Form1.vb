@@ -22,8 +22,6 @@ Public Class Form1
         result = OFD.ShowDialog
 
         If OFD.FileName <> "" Then
-            Dim selectedFile As String
-            selectedFile = OFD.FileName
             CorePlayer.URL = OFD.FileName
             PlayBar.Enabled = True
             FForwBtn.Enabled = True
@@ -123,7 +121,7 @@ Public Class Form1
             If (CorePlayer.currentMedia.duration = 0.0) Then
                 PlayBar.Value = 0
             Else
-                Dim barvalue As Double = (Convert.ToDouble(PlayBar.Value) / 100)  'value of the trackbar = 50% it will be a precentage in Double number
+                Dim barvalue As Double = (PlayBar.Value / 100)  'value of the trackbar = 50% it will be a precentage in Double number
                 Dim length As Integer = Convert.ToInt32(CorePlayer.currentMedia.duration * 1000) 'this will convert the total duration to milliseconds and changing that value in integer simply save the milliseconds value to length.
                 ''Next is changing length from milliseconds to seconds because we will use the barvalue(it is in percentage 50 out of a 100).
                 ''So 50% of the total duration is: %*totalduration so 50% * 120(seconds for the file) = 60.
