@@ -84,7 +84,7 @@ Public Class Form1
             End If
         Catch ex As Exception
             DurationTimer.Enabled = False
-            MsgBox("Please Load MP3 File.", 48)
+            MsgBox("Please Load MP3 File.", MsgBoxStyle.Exclamation)
         End Try
         Duration.Text = CorePlayer.Ctlcontrols.currentPositionString
         ' Checked after the Try so a finished or stopped track always resets the display, even
