@@ -72,15 +72,14 @@ Public Class Form1
     ''' </summary>
     Private Sub DurationTimer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DurationTimer.Tick
         Try
-            Dim currentposSeconds As Integer = Convert.ToInt32(CorePlayer.Ctlcontrols.currentPosition * 1000)
-            ' Both values are in milliseconds despite the names.
-            Dim totalDurationSeconds As Integer = _
+            Dim currentPosMilliseconds As Integer = Convert.ToInt32(CorePlayer.Ctlcontrols.currentPosition * 1000)
+            Dim totalDurationMilliseconds As Integer = _
                 Convert.ToInt32(CorePlayer.currentMedia.duration * 1000)
             ' A zero or unknown duration would divide by zero.
-            If Not (totalDurationSeconds <= 0) Then
+            If Not (totalDurationMilliseconds <= 0) Then
                 ' PlayBar keeps its default Maximum of 100, so this is the percentage played, e.g.
                 ' 30000 * 100 / 120000 = 25.
-                PlayBar.Value = Convert.ToInt32(((currentposSeconds * 100) / totalDurationSeconds))
+                PlayBar.Value = Convert.ToInt32(((currentPosMilliseconds * 100) / totalDurationMilliseconds))
             End If
         Catch ex As Exception
             DurationTimer.Enabled = False
